@@ -71,6 +71,7 @@ Namespace ContactsDataSetTableAdapters
             Me._adapter = New SqliteDataAdapter(SelectText, connection)
             Me._adapter.InsertCommand = New SqliteCommand("INSERT INTO Contacts (" & String.Join(", ", fields) & ") VALUES (@" & _
                                                           String.Join(", @", fields) & "); SELECT last_insert_rowid() AS ID", connection)
+            Me._adapter.InsertCommand.UpdatedRowSource = UpdateRowSource.FirstReturnedRecord
             Me._adapter.UpdateCommand = New SqliteCommand("UPDATE Contacts SET " & _
                                                           String.Join(", ", fields.Select(Function(f) f & " = @" & f)) & " WHERE ID = @ID", connection)
             Me._adapter.DeleteCommand = New SqliteCommand("DELETE FROM Contacts WHERE ID = @ID", connection)

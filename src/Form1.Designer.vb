@@ -308,6 +308,7 @@ Partial Class Form1
         '
         'ContactsDataGridView
         '
+        Me.ContactsDataGridView.AllowUserToAddRows = False
         Me.ContactsDataGridView.AutoGenerateColumns = False
         Me.ContactsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9})
         Me.ContactsDataGridView.DataSource = Me.ContactsBindingSource
@@ -503,6 +504,7 @@ Partial Class Form1
         '
         'ContactsDataGridView1
         '
+        Me.ContactsDataGridView1.AllowUserToAddRows = False
         Me.ContactsDataGridView1.AutoGenerateColumns = False
         Me.ContactsDataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn15, Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18})
         Me.ContactsDataGridView1.DataSource = Me.ContactsBindingSource
@@ -675,6 +677,7 @@ Partial Class Form1
         '
         'ContactsDataGridView2
         '
+        Me.ContactsDataGridView2.AllowUserToAddRows = False
         Me.ContactsDataGridView2.AutoGenerateColumns = False
         Me.ContactsDataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn19, Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn22, Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn24, Me.DataGridViewTextBoxColumn25, Me.DataGridViewTextBoxColumn26, Me.DataGridViewTextBoxColumn27})
         Me.ContactsDataGridView2.DataSource = Me.ContactsBindingSource
@@ -1038,6 +1041,7 @@ Partial Class Form1
         '
         'ContactsDataGridView3
         '
+        Me.ContactsDataGridView3.AllowUserToAddRows = False
         Me.ContactsDataGridView3.AutoGenerateColumns = False
         Me.ContactsDataGridView3.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn28, Me.DataGridViewTextBoxColumn29, Me.DataGridViewTextBoxColumn30, Me.DataGridViewTextBoxColumn31, Me.DataGridViewTextBoxColumn32, Me.DataGridViewTextBoxColumn33, Me.DataGridViewTextBoxColumn34, Me.DataGridViewTextBoxColumn35, Me.DataGridViewTextBoxColumn36})
         Me.ContactsDataGridView3.DataSource = Me.ContactsBindingSource

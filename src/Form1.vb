@@ -38,6 +38,8 @@ Public Class Form1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Me.ContactsBindingSource.AddNew()
+        ' Mono's BindingSource.AddNew leaves the position where it was: move to the new row, as .NET does.
+        Me.ContactsBindingSource.MoveLast()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
