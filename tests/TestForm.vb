@@ -30,9 +30,10 @@ Friend Module TestForm
     End Property
 
     'Points |DataDirectory| at a new folder whose Contacts.db holds the given contacts, a row of Fields each.
+    'Without contacts the folder holds no database yet, as at a first start.
     Friend Sub NewDatabase(ParamArray contacts As String()())
-        Dim folder = NewFolder()
-        AppDomain.CurrentDomain.SetData("DataDirectory", folder)
+        AppDomain.CurrentDomain.SetData("DataDirectory", NewFolder())
+        If contacts.Length = 0 Then Return
         Execute("CREATE TABLE Contacts (ID INTEGER PRIMARY KEY AUTOINCREMENT, FirstName TEXT, LastName TEXT, Address TEXT, " &
                 "City TEXT, State TEXT, Zip TEXT, Phone TEXT, Email TEXT)")
         For Each contact In contacts
