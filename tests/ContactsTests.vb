@@ -3,25 +3,22 @@ Imports Xunit
 
 Public Class ContactsTests
 
-    Private ReadOnly Ada As String() = {"Ada", "Lovelace", "12 St James's Sq", "London", "LN", "10001", "555-0101", "ada@example.org"}
-    Private ReadOnly Alan As String() = {"Alan", "Turing", "2 Hamilton Tce", "Bletchley", "BK", "20002", "555-0102", "alan@example.org"}
-    Private ReadOnly Grace As String() = {"Grace", "Hopper", "9 Navy Yard", "Arlington", "VA", "30003", "555-0103", "grace@example.org"}
-
-    Private Function OpenOn(ParamArray contacts As String()()) As Form1
-        NewDatabase(contacts)
-        Dim form As Form1 = Nothing
-        Open(form)
-        Return form
-    End Function
-
     Private Sub ShowTab(form As Form, index As Integer)
         Find(Of TabControl)(form, "TabControl1").SelectedIndex = index
+    End Sub
+
+    'Types a last name on the Search Contacts tab and clicks Search.
+    Private Sub Search(form As Form, lastName As String)
+        ShowTab(form, 5)
+        Dim searchStrip = Find(Of ToolStrip)(form, "FillBySearchToolStrip")
+        searchStrip.Items("SearchToolStripTextBox").Text = lastName
+        searchStrip.Items("FillBySearchToolStripButton").PerformClick()
     End Sub
 
     <Fact>
     Public Sub CurrentContactsListsEveryContact()
         Dim form = OpenOn(Ada, Alan)
-        Assert.Equal({"1 " & String.Join(" ", Ada), "2 " & String.Join(" ", Alan)}, Shown(Find(Of DataGridView)(form, "ContactsDataGridView")))
+        Assert.Equal({Line(1, Ada), Line(2, Alan)}, Shown(Find(Of DataGridView)(form, "ContactsDataGridView")))
         form.Close()
     End Sub
 
@@ -32,7 +29,7 @@ Public Class ContactsTests
         Click(form, "Button1")
         Type(form, "", Alan)
         Assert.Equal("Saved", Answer(Sub() Click(form, "Button2")))
-        Assert.Equal({"1 " & String.Join(" ", Ada), "2 " & String.Join(" ", Alan)}, Stored())
+        Assert.Equal({Line(1, Ada), Line(2, Alan)}, Stored())
         form.Close()
     End Sub
 
@@ -44,7 +41,7 @@ Public Class ContactsTests
         grid.CurrentCell = grid.Rows(1).Cells(1)
         Type(form, "1", Grace)
         Assert.Equal("Changes Saved", Answer(Sub() Click(form, "Button3")))
-        Assert.Equal({"1 " & String.Join(" ", Ada), "2 " & String.Join(" ", Grace)}, Stored())
+        Assert.Equal({Line(1, Ada), Line(2, Grace)}, Stored())
         form.Close()
     End Sub
 
@@ -55,19 +52,17 @@ Public Class ContactsTests
         Dim grid = Find(Of DataGridView)(form, "ContactsDataGridView2")
         grid.CurrentCell = grid.Rows(0).Cells(1)
         Assert.Equal("Deleted", Answer(Sub() Click(form, "Button4")))
-        Assert.Equal({"2 " & String.Join(" ", Alan)}, Stored())
-        Assert.Equal({"2 " & String.Join(" ", Alan)}, Shown(Find(Of DataGridView)(form, "ContactsDataGridView")))
+        Assert.Equal({Line(2, Alan)}, Stored())
+        Assert.Equal({Line(2, Alan)}, Shown(Find(Of DataGridView)(form, "ContactsDataGridView")))
         form.Close()
     End Sub
 
     <Fact>
     Public Sub SearchShowsOnlyTheContactsWithThatLastName()
         Dim form = OpenOn(Ada, Alan, Grace)
-        ShowTab(form, 5)
-        CType(Find(Of ToolStrip)(form, "FillBySearchToolStrip").Items("SearchToolStripTextBox"), ToolStripTextBox).Text = "Turing"
-        CType(Find(Of ToolStrip)(form, "FillBySearchToolStrip").Items("FillBySearchToolStripButton"), ToolStripButton).PerformClick()
+        Search(form, "Turing")
         For Each grid In {"ContactsDataGridView", "ContactsDataGridView1", "ContactsDataGridView2", "ContactsDataGridView3"}
-            Assert.Equal({"2 " & String.Join(" ", Alan)}, Shown(Find(Of DataGridView)(form, grid)))
+            Assert.Equal({Line(2, Alan)}, Shown(Find(Of DataGridView)(form, grid)))
         Next
         form.Close()
     End Sub
@@ -76,8 +71,7 @@ Public Class ContactsTests
     Public Sub AnErrorDuringTheSearchShowsItsMessage()
         Dim form = OpenOn(Ada)
         Execute("DROP TABLE Contacts")
-        ShowTab(form, 5)
-        Dim message = Answer(Sub() CType(Find(Of ToolStrip)(form, "FillBySearchToolStrip").Items("FillBySearchToolStripButton"), ToolStripButton).PerformClick())
+        Dim message = Answer(Sub() Search(form, "Lovelace"))
         Assert.Contains("no such table: Contacts", message)
         form.Close()
     End Sub
@@ -92,7 +86,7 @@ Public Class ContactsTests
         ShowTab(form, 2)
         Type(form, "1", Grace)
         Assert.Equal("Changes Saved", Answer(Sub() Click(form, "Button3")))
-        Assert.Equal({"1 " & String.Join(" ", Grace)}, Stored())
+        Assert.Equal({Line(1, Grace)}, Stored())
         form.Close()
     End Sub
 

@@ -12,6 +12,15 @@ Friend Module TestForm
 
     Friend Const Fields As String = "FirstName, LastName, Address, City, State, Zip, Phone, Email"
 
+    Friend ReadOnly Ada As String() = {"Ada", "Lovelace", "12 St James's Sq", "London", "LN", "10001", "555-0101", "ada@example.org"}
+    Friend ReadOnly Alan As String() = {"Alan", "Turing", "2 Hamilton Tce", "Bletchley", "BK", "20002", "555-0102", "alan@example.org"}
+    Friend ReadOnly Grace As String() = {"Grace", "Hopper", "9 Navy Yard", "Arlington", "VA", "30003", "555-0103", "grace@example.org"}
+
+    'A contact as Stored() and Shown() give it.
+    Friend Function Line(id As Integer, contact As String()) As String
+        Return id & " " & String.Join(" ", contact)
+    End Function
+
     Sub New()
         'My.Settings keeps its user.config under XDG_DATA_HOME: the test's folder, not the user's.
         Environment.SetEnvironmentVariable("XDG_DATA_HOME", NewFolder())
@@ -91,6 +100,14 @@ Friend Module TestForm
         Dim opened As New Form1()
         form = opened
         Return Answer(Sub() opened.Show())
+    End Function
+
+    'Loads Form1 over a new database with the given contacts, at a first start.
+    Friend Function OpenOn(ParamArray contacts As String()()) As Form1
+        NewDatabase(contacts)
+        Dim form As Form1 = Nothing
+        Open(form)
+        Return form
     End Function
 
     Friend Function Find(Of T As Control)(form As Form, name As String) As T
