@@ -1125,6 +1125,8 @@ Partial Class Form1
         '
         Me.SearchToolStripTextBox.Name = "SearchToolStripTextBox"
         Me.SearchToolStripTextBox.Size = New System.Drawing.Size(200, 25)
+        ' Mono sizes a ToolStripTextBox by its text and ignores Size: a minimum keeps it 200 wide.
+        Me.SearchToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(200, 0)
         '
         'FillBySearchToolStripButton
         '

@@ -46,6 +46,8 @@ Public Class Form1
         Me.Validate()
         Me.ContactsBindingSource.EndEdit()
         Me.ContactsTableAdapter.Update(Me.ContactsDataSet.Contacts)
+        ' Mono's grids add a line when the new row is committed: make every view read the list again.
+        Me.ContactsBindingSource.ResetBindings(False)
         MessageBox.Show("Saved", "Saved", MessageBoxButtons.OK)
     End Sub
 

@@ -23,13 +23,18 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
-    Public Sub AddNewThenSaveStoresTheContact()
+    Public Sub AddNewThenSaveStoresTheContactAndEveryShownTabShowsIt()
         Dim form = OpenOn(Ada)
+        ShowTab(form, 3)
         ShowTab(form, 1)
         Click(form, "Button1")
         Type(form, "", Alan)
         Assert.Equal("Saved", Answer(Sub() Click(form, "Button2")))
         Assert.Equal({Line(1, Ada), Line(2, Alan)}, Stored())
+        For Each grid In {"ContactsDataGridView", "ContactsDataGridView2"}
+            Assert.Equal(Stored(), Shown(Find(Of DataGridView)(form, grid)))
+        Next
+        Assert.Equal("2", Find(Of TextBox)(form, "IDTextBox2").Text)
         form.Close()
     End Sub
 
@@ -64,6 +69,15 @@ Public Class ContactsTests
         For Each grid In {"ContactsDataGridView", "ContactsDataGridView1", "ContactsDataGridView2", "ContactsDataGridView3"}
             Assert.Equal({Line(2, Alan)}, Shown(Find(Of DataGridView)(form, grid)))
         Next
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TheSearchBoxIsAsWideAsTheDesignerMakesIt()
+        Dim form = OpenOn(Ada)
+        ShowTab(form, 5)
+        Application.DoEvents()
+        Assert.Equal(200, Find(Of ToolStrip)(form, "FillBySearchToolStrip").Items("SearchToolStripTextBox").Width)
         form.Close()
     End Sub
 
