@@ -59,13 +59,14 @@ Public Class Form1
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        If Me.ContactsBindingSource.Current Is Nothing Then Exit Sub
         Dim row As DataRow = CType(Me.ContactsBindingSource.Current, DataRowView).Row
         Me.ContactsBindingSource.EndEdit()
         row.Delete()
         ' The DELETE must be sent before AcceptChanges, which drops the deleted row from the table
-        ' and leaves nothing to send.
+        ' and leaves nothing to send. Only this row is accepted: other contacts' unsaved edits stay to be saved.
         Me.ContactsTableAdapter.Update(row)
-        Me.ContactsDataSet.AcceptChanges()
+        If row.RowState = DataRowState.Deleted Then row.AcceptChanges()
         MessageBox.Show("Deleted", "Delete", MessageBoxButtons.OK)
     End Sub
 

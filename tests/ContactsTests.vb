@@ -63,6 +63,32 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
+    Public Sub DeleteContactKeepsTheUnsavedEditsOfOtherContacts()
+        Dim form = OpenOn(Ada, Alan)
+        ShowTab(form, 2)
+        Dim grid = Find(Of DataGridView)(form, "ContactsDataGridView1")
+        grid.CurrentCell = grid.Rows(1).Cells(1)
+        Type(form, "1", Grace)
+        ShowTab(form, 3)
+        Dim deleteGrid = Find(Of DataGridView)(form, "ContactsDataGridView2")
+        deleteGrid.CurrentCell = deleteGrid.Rows(0).Cells(1)
+        Assert.Equal("Deleted", Answer(Sub() Click(form, "Button4")))
+        ShowTab(form, 2)
+        Assert.Equal("Changes Saved", Answer(Sub() Click(form, "Button3")))
+        Assert.Equal({Line(2, Grace)}, Stored())
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DeleteContactWithNoContactsDoesNothing()
+        Dim form = OpenOn()
+        ShowTab(form, 3)
+        Assert.Null(Answer(Sub() Click(form, "Button4")))
+        Assert.Empty(Stored())
+        form.Close()
+    End Sub
+
+    <Fact>
     Public Sub SearchShowsOnlyTheContactsWithThatLastName()
         Dim form = OpenOn(Ada, Alan, Grace)
         Search(form, "Turing")
