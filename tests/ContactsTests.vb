@@ -7,6 +7,13 @@ Public Class ContactsTests
         Find(Of TabControl)(form, "TabControl1").SelectedIndex = index
     End Sub
 
+    'Shows a tab and picks the contact at index in its grid, as a user clicks it.
+    Private Sub Pick(form As Form, tab As Integer, gridName As String, index As Integer)
+        ShowTab(form, tab)
+        Dim grid = Find(Of DataGridView)(form, gridName)
+        grid.CurrentCell = grid.Rows(index).Cells(1)
+    End Sub
+
     'Types a last name on the Search Contacts tab and clicks Search.
     Private Sub Search(form As Form, lastName As String)
         ShowTab(form, 5)
@@ -41,9 +48,7 @@ Public Class ContactsTests
     <Fact>
     Public Sub SaveChangesStoresTheEditOfThePickedContact()
         Dim form = OpenOn(Ada, Alan)
-        ShowTab(form, 2)
-        Dim grid = Find(Of DataGridView)(form, "ContactsDataGridView1")
-        grid.CurrentCell = grid.Rows(1).Cells(1)
+        Pick(form, 2, "ContactsDataGridView1", 1)
         Type(form, "1", Grace)
         Assert.Equal("Changes Saved", Answer(Sub() Click(form, "Button3")))
         Assert.Equal({Line(1, Ada), Line(2, Grace)}, Stored())
@@ -53,9 +58,7 @@ Public Class ContactsTests
     <Fact>
     Public Sub DeleteContactRemovesThePickedContact()
         Dim form = OpenOn(Ada, Alan)
-        ShowTab(form, 3)
-        Dim grid = Find(Of DataGridView)(form, "ContactsDataGridView2")
-        grid.CurrentCell = grid.Rows(0).Cells(1)
+        Pick(form, 3, "ContactsDataGridView2", 0)
         Assert.Equal("Deleted", Answer(Sub() Click(form, "Button4")))
         Assert.Equal({Line(2, Alan)}, Stored())
         Assert.Equal({Line(2, Alan)}, Shown(Find(Of DataGridView)(form, "ContactsDataGridView")))
@@ -65,13 +68,9 @@ Public Class ContactsTests
     <Fact>
     Public Sub DeleteContactKeepsTheUnsavedEditsOfOtherContacts()
         Dim form = OpenOn(Ada, Alan)
-        ShowTab(form, 2)
-        Dim grid = Find(Of DataGridView)(form, "ContactsDataGridView1")
-        grid.CurrentCell = grid.Rows(1).Cells(1)
+        Pick(form, 2, "ContactsDataGridView1", 1)
         Type(form, "1", Grace)
-        ShowTab(form, 3)
-        Dim deleteGrid = Find(Of DataGridView)(form, "ContactsDataGridView2")
-        deleteGrid.CurrentCell = deleteGrid.Rows(0).Cells(1)
+        Pick(form, 3, "ContactsDataGridView2", 0)
         Assert.Equal("Deleted", Answer(Sub() Click(form, "Button4")))
         ShowTab(form, 2)
         Assert.Equal("Changes Saved", Answer(Sub() Click(form, "Button3")))
